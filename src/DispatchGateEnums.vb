@@ -203,6 +203,20 @@ Friend Enum EngineType
     ScannerAndEmail = 62
 End Enum
 
+''' Represents the device a vehicle is reached by (Vehicles.vehEngineType)
+'''  Possible Values: None, MobileNG, ScannerII, EMail etc
+Friend Enum VehicleEngineType
+    None = 0
+    MobileNG
+    ScannerII
+    EMail
+    TCS2Terminal
+    TCS3Terminal
+    TCS4Plus
+    ScannerIII
+    SMS
+End Enum
+
 Friend Enum FilterOperand
     Equals
     NotEquals
@@ -407,6 +421,19 @@ Public Enum LorrinixObjectsType
     None
     LicenceByteData
     ExportReport
+End Enum
+
+End Module
+
+''' Contains DispatchGate job related enumerations
+Module DispatchGateJobEnums
+
+''' Defines which clients the zone is taken from (optZoneDetails)
+'''  Possible Values: None, All, ClientOnly
+Friend Enum ZoneDetailsType
+    None = 0
+    All
+    ClientOnly
 End Enum
 
 End Module

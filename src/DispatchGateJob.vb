@@ -82,7 +82,7 @@ Public Class DispatchGateJob
             'Store passed Oledb connection strings
             DispatchGateJobDataManager.Instance.UserName = userName
             ' Both strings are stored before CheckDatabaseConnections, which takes no arguments.
-            DispatchGateJobDataManager.Instance.ZenveraLibConnString = acardalibOleDbConnString
+            DispatchGateJobDataManager.Instance.AcardaLibConnString = acardalibOleDbConnString
             DispatchGateJobDataManager.Instance.DispatcherConnString = dispatcherOleDbConnString
 
             Dim exception As Exception = _
@@ -98,7 +98,7 @@ Public Class DispatchGateJob
 
                 DispatchGateJobLogging.LogMessage("ZenveraLib database connection {0} ({1})", _
                                           DispatchGateJobLogging.LogSeverity.Useful, _
-                                          MaskPassword(DispatchGateJobDataManager.Instance.ZenveraLibConnString), _
+                                          MaskPassword(DispatchGateJobDataManager.Instance.AcardaLibConnString), _
                                           System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
             Else
                 'throw exception

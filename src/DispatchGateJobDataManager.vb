@@ -203,9 +203,9 @@ Friend Class DispatchGateJobDataManager
 
                 '============================================================================================
                 '3. EMAIL STATUS
-                If (dgJob.jobEmailStatus = DispatchGateEnums.EmailStatus.None AndAlso client.cliSendEmail = True) Then
+                If (dgJob.jobEmailStatus = DispatchGateEnums.EmailStatus.NoEmail AndAlso client.cliSendEmail = True) Then
                     'Force email status to pending send since its not set and client wants us to send
-                    dgJob.jobEmailStatus = DispatchGateEnums.EmailStatus.PendingSend
+                    dgJob.jobEmailStatus = DispatchGateEnums.EmailStatus.SendEmail
                 End If
                 DispatchGateJobLogging.LogMessage("Job email status [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, System.Enum.Parse(GetType(DispatchGateEnums.EmailStatus), dgJob.jobEmailStatus.ToString).ToString)
 
@@ -234,7 +234,7 @@ Friend Class DispatchGateJobDataManager
                 Dim zoneClientRID As Integer
                 '0=None 1=From 2=To
                 Select Case options.optClientDetails
-                    Case DispatchGateJobEnums.ClientDetailsType.From
+                    Case DispatchGateEnums.ClientSource.FromClient
                         ' The client is copied only when every From field is empty. If the caller
                         ' filled even one From field, the whole caller address is kept, with no
                         ' merging.
@@ -254,7 +254,7 @@ Friend Class DispatchGateJobDataManager
                             emailAddress = client.cliEmail
                             DispatchGateJobLogging.LogMessage("Copied client RID [{1}] details to [From] address fields ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, client.cliClientRID)
                         End If
-                    Case DispatchGateJobEnums.ClientDetailsType.To
+                    Case DispatchGateEnums.ClientSource.ToClient
                         If (String.IsNullOrEmpty(dgJob.jobToAddressLine1) AndAlso String.IsNullOrEmpty(dgJob.jobToAddressLine2) AndAlso String.IsNullOrEmpty(dgJob.jobToCity) AndAlso String.IsNullOrEmpty(dgJob.jobToClient) AndAlso String.IsNullOrEmpty(dgJob.jobToContactMob) AndAlso String.IsNullOrEmpty(dgJob.jobToContactName) AndAlso String.IsNullOrEmpty(dgJob.jobToContactTel) AndAlso String.IsNullOrEmpty(dgJob.jobToSuburb) AndAlso String.IsNullOrEmpty(dgJob.jobToCountry) AndAlso String.IsNullOrEmpty(dgJob.jobToPostCode) AndAlso String.IsNullOrEmpty(dgJob.jobToState)) Then
                             dgJob.jobToAddressLine1 = client.cliPhysicalAddress1
                             dgJob.jobToAddressLine2 = client.cliPhysicalAddress2
@@ -283,7 +283,7 @@ Friend Class DispatchGateJobDataManager
                         ' From and To both take the single address captured in step 6, whichever
                         ' side was filled there. If step 6 copied nothing, the job email stays
                         ' empty.
-                        Case DispatchGateJobEnums.ClientEmailType.From, DispatchGateJobEnums.ClientEmailType.To
+                        Case DispatchGateEnums.ClientSource.FromClient, DispatchGateEnums.ClientSource.ToClient
                             dgJob.jobEmailAddress = emailAddress
                         Case Else
                             dgJob.jobEmailAddress = String.Empty
@@ -302,10 +302,10 @@ Friend Class DispatchGateJobDataManager
                 '9. FULL ADDRESS
                 If (String.IsNullOrEmpty(dgJob.jobSiteAddress)) Then
                     Select Case options.optFullAddress
-                        Case DispatchGateJobEnums.FullAddressType.From
+                        Case DispatchGateEnums.ClientSource.FromClient
                             dgJob.jobSiteAddress = dgJob.FromAddress.Trim
                             DispatchGateJobLogging.LogMessage("Copied [From] address details to [Site Address] field ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
-                        Case DispatchGateJobEnums.FullAddressType.To
+                        Case DispatchGateEnums.ClientSource.ToClient
                             dgJob.jobSiteAddress = dgJob.ToAddress.Trim
                             DispatchGateJobLogging.LogMessage("Copied [To] address details to [Site Address] field ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
                         Case Else
@@ -354,11 +354,11 @@ Friend Class DispatchGateJobDataManager
                 If (options.optCalcLeadTime = True) Then
                     Dim leadTimeMins As Integer
                     Select Case options.optSuburbLeadtime
-                        Case DispatchGateJobEnums.SuburbLeadTimeType.From
+                        Case DispatchGateEnums.ClientSource.FromClient
                             If (Not String.IsNullOrEmpty(dgJob.jobFromSuburb)) Then
                                 leadTimeMins = GetLeadTime(dgJob.jobFromSuburb)
                             End If
-                        Case DispatchGateJobEnums.SuburbLeadTimeType.To
+                        Case DispatchGateEnums.ClientSource.ToClient
                             If (Not String.IsNullOrEmpty(dgJob.jobToSuburb)) Then
                                 leadTimeMins = GetLeadTime(dgJob.jobToSuburb)
                             End If
@@ -379,13 +379,13 @@ Friend Class DispatchGateJobDataManager
                 'Vehicle is already assigned if client vehicle was added
                 'Otherwise client Default vehicles are not needed, we set them here
                 Select Case dgJob.ClientDefaultVehicle
-                    Case DispatchGateJobEnums.ClientDefaultVehicleType.First
+                    Case DispatchGateEnums.ClientVehicle.Default1
                         dgJob.jobVehicle = client.cliDefaultVehicle
-                        dgJob.jobSusRID = DispatchGateEnums.JobStatus.Allocated
+                        dgJob.jobSusRID = DispatchGateEnums.JobStatus.Dispatch
 
-                    Case DispatchGateJobEnums.ClientDefaultVehicleType.Second
+                    Case DispatchGateEnums.ClientVehicle.Default2
                         dgJob.jobVehicle = client.cliDefaultVehicle2
-                        dgJob.jobSusRID = DispatchGateEnums.JobStatus.Allocated
+                        dgJob.jobSusRID = DispatchGateEnums.JobStatus.Dispatch
 
                 End Select
                 DispatchGateJobLogging.LogMessage("Job vehicle [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobVehicle)
@@ -393,15 +393,15 @@ Friend Class DispatchGateJobDataManager
                 '============================================================================================
                 '14a. SET JOB STATUS
                 If (String.IsNullOrEmpty(dgJob.jobVehicle)) Then
-                    dgJob.jobSusRID = DispatchGateEnums.JobStatus.Pending
+                    dgJob.jobSusRID = DispatchGateEnums.JobStatus.NewJob
                 Else
                     If (Not VehicleHasDevice(dgJob.jobVehicle)) Then
-                        dgJob.jobSusRID = DispatchGateEnums.JobStatus.Pending
+                        dgJob.jobSusRID = DispatchGateEnums.JobStatus.NewJob
                     End If
                 End If
                 Select Case dgJob.jobSusRID
                     'Set job status here to 2 "Pending Dispatch" if not set from client or options for use 'Email'
-                    Case DispatchGateEnums.JobStatus.Allocated
+                    Case DispatchGateEnums.JobStatus.Dispatch
                         ' jobDTNewJob is not set in this method, so the pending-dispatch stamp
                         ' takes whatever new-job time the caller supplied.
                         dgJob.jobDTPendingDispatch = dgJob.jobDTNewJob
@@ -576,17 +576,17 @@ Friend Class DispatchGateJobDataManager
 
                                         'Always force the latest status date time stamps if status changed
                                         Select Case .jobSusRID
-                                            Case DispatchGateEnums.JobStatus.Pending : .jobDTNewJob = currentDate
-                                            Case DispatchGateEnums.JobStatus.Allocated : .jobDTPendingDispatch = currentDate
-                                            Case DispatchGateEnums.JobStatus.ReadyForDispatch : .jobDTJobReceived = currentDate
-                                            Case DispatchGateEnums.JobStatus.PendingMailSending
+                                            Case DispatchGateEnums.JobStatus.NewJob : .jobDTNewJob = currentDate
+                                            Case DispatchGateEnums.JobStatus.Dispatch : .jobDTPendingDispatch = currentDate
+                                            Case DispatchGateEnums.JobStatus.Received : .jobDTJobReceived = currentDate
+                                            Case DispatchGateEnums.JobStatus.Declined
                                                 'Nothing for optSet_DT_Updated with Sending
-                                            Case DispatchGateEnums.JobStatus.JobAccepted : .jobDTJobAccepted = currentDate
+                                            Case DispatchGateEnums.JobStatus.Accepted : .jobDTJobAccepted = currentDate
                                             ' The response time is recalculated from the new-job
                                             ' and started stamps, stored as TimeSpan text.
                                             ' Example: 09:00 to 09:25 gives "00:25:00". Nothing is
                                             ' set unless both stamps have values.
-                                            Case DispatchGateEnums.JobStatus.JobStarted
+                                            Case DispatchGateEnums.JobStatus.Started
                                                 .jobDTJobStarted = currentDate
                                                 'Recalculate job response time if option set
                                                 Dim options As DispatchGateOptions = GetOptions()
@@ -598,8 +598,8 @@ Friend Class DispatchGateJobDataManager
                                                         .jobResponseTime = ts.ToString
                                                     End If
                                                 End If
-                                            Case DispatchGateEnums.JobStatus.JobComplete : .jobDTJobComplete = currentDate
-                                            Case DispatchGateEnums.JobStatus.JobClosed : .jobDTJobClosed = currentDate
+                                            Case DispatchGateEnums.JobStatus.Complete : .jobDTJobComplete = currentDate
+                                            Case DispatchGateEnums.JobStatus.Closed : .jobDTJobClosed = currentDate
                                         End Select
                                         .jobDTLatestStatus = modDispatchGateUtilities.DateNow()
                                     End If

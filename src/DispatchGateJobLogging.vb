@@ -17,6 +17,10 @@ Friend Class DispatchGateJobLogging
         Critical
         LineBreak
         DottedLine
+        Fault = Critical
+        Report = Critical
+        Useful = Information
+        Verbose = Debug
     End Enum
 
 #End Region
