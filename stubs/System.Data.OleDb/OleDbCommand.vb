@@ -1,9 +1,6 @@
 ' Stand-in for the OleDb/Access provider's command and data adapter: the command runs on the
 ' connection's SQLite database, each "?" marker outside quoted text bound to the parameters in
 ' order. The adapter is the framework's own DbDataAdapter, so Fill and Update are its code.
-Imports System.Data.Common
-Imports System.Text
-Imports Microsoft.Data.Sqlite
 
 Namespace System.Data.OleDb
 

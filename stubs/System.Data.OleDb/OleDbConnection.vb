@@ -2,8 +2,6 @@
 ' that "Data Source" names is opened as a SQLite database through Microsoft.Data.Sqlite. Provider
 ' and the other keys are accepted and not used. A file that does not exist fails to open and is
 ' not created, as an Access database does.
-Imports System.Data.Common
-Imports Microsoft.Data.Sqlite
 
 Namespace System.Data.OleDb
 
@@ -12,9 +10,6 @@ Namespace System.Data.OleDb
 
         Friend ReadOnly Inner As New SqliteConnection()
         Private m_ConnectionString As String = String.Empty
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal connectionString As String)
             Me.ConnectionString = connectionString

@@ -1,9 +1,6 @@
 ' Stand-in for the OleDb/Access provider's exception: a SQLite failure, with SQLite's result code
 ' as NativeError and SQLState, except a busy or locked database, which reports Jet's lock error
 ' "3218" as SQLState, as the Access provider does.
-Imports System.Collections.Generic
-Imports System.Data.Common
-Imports Microsoft.Data.Sqlite
 
 Namespace System.Data.OleDb
 

@@ -1,41 +1,11 @@
 ' Stand-in for the OleDb/Access provider's parameters: each holds its value for the command's
-' "?" markers, and its source column for DbDataAdapter.Update; SQLite takes the value's own type.
-Imports System.Collections
-Imports System.Collections.Generic
-Imports System.Data.Common
+' "?" markers, or its source column for DbDataAdapter.Update; SQLite takes the value's own type.
 
 Namespace System.Data.OleDb
-
-    ''' <summary>The OleDb types the table adapters name (values as the real provider has them).</summary>
-    Public Enum OleDbType
-        SmallInt = 2
-        [Integer] = 3
-        [Single] = 4
-        Currency = 6
-        [Date] = 7
-        [Boolean] = 11
-        VarWChar = 202
-        LongVarWChar = 203
-    End Enum
 
     Public NotInheritable Class OleDbParameter
         Inherits DbParameter
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
-            ParameterName = name
-            OleDbType = dataType
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String)
-            Me.New(name, dataType)
-            Me.Size = size
-            Me.SourceColumn = sourceColumn
-        End Sub
-
-        Public Property OleDbType As OleDbType
         Public Overrides Property DbType As DbType
         Public Overrides Property Direction As ParameterDirection = ParameterDirection.Input
         Public Overrides Property IsNullable As Boolean

@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-
 ' The retry rules that every database job rests on.
 Public Class DatabaseErrorHandlerTests
 

@@ -1,6 +1,3 @@
-Imports System.Data.OleDb
-Imports System.IO
-
 ' Database files made in a new temporary folder from the schema scripts shipped with the library.
 Public Class TestDatabases
 
