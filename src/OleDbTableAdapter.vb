@@ -9,7 +9,7 @@ Friend MustInherit Class OleDbTableAdapter
     Friend Property Connection As OleDb.OleDbConnection
 
     ''' <summary>A command on the connection, its "?" markers bound to the values in order.</summary>
-    Protected Function NewCommand(ByVal sql As String, ByVal ParamArray values() As Object) As OleDb.OleDbCommand
+    Private Function NewCommand(ByVal sql As String, ByVal ParamArray values() As Object) As OleDb.OleDbCommand
         Dim command As New OleDb.OleDbCommand(sql, Me.Connection)
         For Each value As Object In values
             command.Parameters.Add(New OleDb.OleDbParameter() With {.Value = value})
@@ -27,25 +27,21 @@ Friend MustInherit Class OleDbTableAdapter
 
     ''' <summary>Runs sql and returns the rows it affected.</summary>
     Protected Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
-        Using command As OleDb.OleDbCommand = NewCommand(sql, values)
-            Dim wasClosed As Boolean = (Me.Connection.State = ConnectionState.Closed)
-            If wasClosed Then Me.Connection.Open()
-            Try
-                Return command.ExecuteNonQuery()
-            Finally
-                If wasClosed Then Me.Connection.Close()
-            End Try
-        End Using
+        Return Run(sql, values, Function(command) command.ExecuteNonQuery())
     End Function
 
     ''' <summary>Runs sql and returns the first column of its first row, or Nothing without one.</summary>
     Protected Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        Dim value As Object = Run(sql, values, Function(command) command.ExecuteScalar())
+        Return If(TypeOf value Is DBNull, Nothing, value)
+    End Function
+
+    Private Function Run(Of T)(ByVal sql As String, ByVal values() As Object, ByVal execute As Func(Of OleDb.OleDbCommand, T)) As T
         Using command As OleDb.OleDbCommand = NewCommand(sql, values)
             Dim wasClosed As Boolean = (Me.Connection.State = ConnectionState.Closed)
             If wasClosed Then Me.Connection.Open()
             Try
-                Dim value As Object = command.ExecuteScalar()
-                Return If(TypeOf value Is DBNull, Nothing, value)
+                Return execute(command)
             Finally
                 If wasClosed Then Me.Connection.Close()
             End Try
