@@ -11,9 +11,9 @@ Imports System.Text
 
 #Region " Variable Deceleration "
     ''' <summary>
-    ''' Marked NonSerialized, so binary deserialization leaves this field Nothing, because field
-    ''' initializers and constructors do not run then. XmlSerializer never writes private
-    ''' fields, so it plays no part in the XML either.
+    ''' Marked NonSerialized, so binary serialization skips it. Field initializers and
+    ''' constructors do not run on binary deserialization, so OnDeserialized makes a new one.
+    ''' XmlSerializer never writes private fields, so it plays no part in the XML either.
     ''' </summary>
     <NonSerialized()> Private dgv As New DispatchGateValidation
 
@@ -85,9 +85,8 @@ Imports System.Text
     ''' </summary>
     <Xml.Serialization.XmlIgnore()> Public ReadOnly Property ValidationErrors As String
         Get
-            ' The Nothing test covers an instance restored by binary deserialization, where
-            ' dgv was not rebuilt. An empty dgv.ToString also gives String.Empty, so callers
-            ' can test for errors with String.IsNullOrEmpty.
+            ' An empty dgv.ToString gives String.Empty, so callers can test for errors with
+            ' String.IsNullOrEmpty.
             If Not dgv Is Nothing AndAlso Not String.IsNullOrEmpty(dgv.ToString) Then
                 Return dgv.ToString
             Else
@@ -104,6 +103,13 @@ Imports System.Text
     ''' </summary>
     Public Sub New()
 
+    End Sub
+
+    ''' <summary>
+    ''' Binary deserialization skips the NonSerialized validator, so the setters get a new one.
+    ''' </summary>
+    <Runtime.Serialization.OnDeserialized()> Private Sub OnDeserialized(ByVal context As Runtime.Serialization.StreamingContext)
+        dgv = New DispatchGateValidation
     End Sub
 
     ''' <summary>

@@ -72,11 +72,15 @@ Friend Class DispatchGateJobDataManager
     Friend Function CheckDatabaseConnections() As System.Exception
         Try
             'Open and close the DB connection to test it
-            AcardaLibConn.Open()
-            AcardaLibConn.Close()
+            Using conn As System.Data.OleDb.OleDbConnection = AcardaLibConn
+                conn.Open()
+                conn.Close()
+            End Using
 
-            DispatcherConn.Open()
-            DispatcherConn.Close()
+            Using conn As System.Data.OleDb.OleDbConnection = DispatcherConn
+                conn.Open()
+                conn.Close()
+            End Using
         Catch ex As System.Data.OleDb.OleDbException
             Return New DispatchGateJobException(DGJErrorCode.OleDbConnectionFailed, ex.Message, ex)
         Catch ex As System.Exception
@@ -120,6 +124,8 @@ Friend Class DispatchGateJobDataManager
                     client = GetClientDetailsByClientRID(dgJob.jobClientRID)
                     If (client Is Nothing) Then
                         DispatchGateJobLogging.LogMessage("Getting client by clientRID [{1}] returned no result proceeding to check account number ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobClientRID)
+                        ' The caller's RID names no client, so step 5 takes the resolved client's.
+                        dgJob.jobClientRID = 0
                     End If
                 End If
 
@@ -329,7 +335,7 @@ Friend Class DispatchGateJobDataManager
                 '11. COST
                 If (options.optJRAutoCost = True) Then
                     ' An explicit non-zero cost from the caller is never replaced. The lookup uses
-                    ' jobClientRID, which may be the caller's RID rather than the resolved
+                    ' jobClientRID, the caller's RID when it names a client, else the resolved
                     ' client's.
                     If (dgJob.jobCost.Equals(Decimal.Zero)) Then
                         dgJob.jobCost = GetCost(dgJob.jobClientRID, dgJob.jobType)
@@ -448,6 +454,8 @@ Friend Class DispatchGateJobDataManager
                 DispatchGateJobLogging.LogMessage("Job dispatch centre [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobDispatchCentreRID)
 
                 '============================================================================================
+                ' Kept across retries, so a retry after the insert succeeded does not insert again.
+                Dim rowsCount As Integer
                 Do
                     Try
                         'Insert the job into DB
@@ -464,7 +472,7 @@ Friend Class DispatchGateJobDataManager
                             dsJobs.AddJobsRow(dtRowJobs)
                             dtRowJobs.SyncJobsRecordData(dgJob)
 
-                            Dim rowsCount As Integer = jobsTableAdapter.Update(dsJobs)
+                            If (rowsCount = 0) Then rowsCount = jobsTableAdapter.Update(dsJobs)
                             If (rowsCount > 0) Then
                                 ' The new RID is read back by job number, which the Lock counter
                                 ' makes distinct for each job added through this code.
@@ -619,7 +627,7 @@ Friend Class DispatchGateJobDataManager
                                                         DispatchGateJobLogging.LogMessage("Failed to insert status history for updated job RID [{1}] job number [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, .jobJobRID, .jobJobNumber)
                                                     End If
                                                 Catch ex As Exception
-                                                    DispatchGateJobLogging.LogMessage("Error occurred inserting status history for updated job RID [{1}] job number [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, ex.Message, .jobJobRID, .jobJobNumber)
+                                                    DispatchGateJobLogging.LogMessage("Error occurred inserting status history [{1}] for updated job RID [{2}] job number [{3}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, ex.Message, .jobJobRID, .jobJobNumber)
                                                 End Try
                                             End Using
                                         End If

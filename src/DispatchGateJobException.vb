@@ -15,8 +15,7 @@ Public NotInheritable Class DispatchGateJobException
     ''' </summary>
     Private m_ErrorCode As DGJErrorCode
     ''' <summary>
-    ''' ErrorCode is not written by GetObjectData and not read back by the serialization
-    ''' constructor, so a deserialized instance reports the enum's default value.
+    ''' GetObjectData writes ErrorCode and the serialization constructor reads it back.
     ''' </summary>
     Public ReadOnly Property ErrorCode() As DGJErrorCode
         Get
@@ -69,6 +68,7 @@ Public NotInheritable Class DispatchGateJobException
     Private Sub New(ByVal info As SerializationInfo, _
                     ByVal context As StreamingContext)
         MyBase.New(info, context)
+        m_ErrorCode = CType(info.GetInt32("ErrorCode"), DGJErrorCode)
     End Sub
 
 #End Region
@@ -90,7 +90,7 @@ Public NotInheritable Class DispatchGateJobException
         ' this class must be written here and read back in the private constructor.
         MyBase.GetObjectData(info, context)
 
-        'nothing to add here
+        info.AddValue("ErrorCode", CInt(m_ErrorCode))
 
     End Sub
 

@@ -15,7 +15,7 @@ Imports System.Xml.Serialization
     ''' <summary>
     ''' NonSerialized makes binary serialization skip the validator. Formatter-based
     ''' deserialization runs neither field initializers nor the constructor, so after a binary
-    ''' round trip dgv is Nothing. ValidationErrors allows for that. XmlSerializer does run the
+    ''' round trip OnDeserialized makes a new one. XmlSerializer does run the
     ''' public parameterless constructor, so during XML deserialization dgv exists. Every
     ''' checked string element then passes through the same ValidateLength call as a normal
     ''' assignment.
@@ -180,6 +180,13 @@ Imports System.Xml.Serialization
     End Sub
 
     ''' <summary>
+    ''' Binary deserialization skips the NonSerialized validator, so the setters get a new one.
+    ''' </summary>
+    <Runtime.Serialization.OnDeserialized()> Private Sub OnDeserialized(ByVal context As Runtime.Serialization.StreamingContext)
+        dgv = New DispatchGateValidation
+    End Sub
+
+    ''' <summary>
     ''' Turns the current record into a new job. It keeps the clients, addresses, contacts,
     ''' vehicle, notes, custom fields, log, invoice reference and dispatch centre. Identity goes
     ''' to 0, progress timestamps are cleared, schedule timestamps restart at DateNowZeroSeconds
@@ -219,8 +226,7 @@ Imports System.Xml.Serialization
 
     ''' <summary>
     ''' Returns the text the validator has collected from setter calls. It is String.Empty when
-    ''' nothing has been recorded or when dgv is Nothing after binary deserialization. XmlIgnore
-    ''' keeps it out of the XML.
+    ''' nothing has been recorded. XmlIgnore keeps it out of the XML.
     ''' </summary>
     <XmlIgnore()> Public ReadOnly Property ValidationErrors() As String
         Get

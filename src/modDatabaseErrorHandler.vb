@@ -36,7 +36,7 @@ Module modDatabaseErrorHandler
                             Dim ex As DBConcurrencyException = TryCast(exc, DBConcurrencyException)
 
                             If ex IsNot Nothing Then
-                                DispatchGateJobLogging.LogMessage("({0})", DispatchGateJobLogging.LogSeverity.Report, methodName, ex.Message)
+                                DispatchGateJobLogging.LogMessage("[{1}] ({0})", DispatchGateJobLogging.LogSeverity.Report, methodName, ex.Message)
                             End If
 
                             Return False

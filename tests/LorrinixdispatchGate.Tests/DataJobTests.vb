@@ -72,8 +72,9 @@ Public Class DataJobTests
         Dim history = Manager.GetJobStatusHistory(job.jobJobRID)
         Assert.Equal("tester created new job", Assert.Single(history).sthReason)
 
-        Assert.Equal(DGJobResult.Success, Manager.AddNewJob(New DispatchGateJobRecord With {.jobAccountNumber = "ACC1", .jobType = "Courier", .ClientDefaultVehicle = 2}).Result)
+        Assert.Equal(DGJobResult.Success, Manager.AddNewJob(New DispatchGateJobRecord With {.jobClientRID = 7, .jobAccountNumber = "ACC1", .jobType = "Courier", .ClientDefaultVehicle = 2}).Result)
         Dim second = Manager.GetJobDetail(1043)
+        Assert.Equal(1, second.jobClientRID)
         Assert.Equal(25D, second.jobCost)
         Assert.Equal("CAR2", second.jobVehicle)
         Assert.Equal(DispatchGateEnums.JobStatus.NewJob, CType(second.jobSusRID, DispatchGateEnums.JobStatus))
