@@ -75,7 +75,7 @@ Public Class DispatchGateJob
         DispatchGateJobLogging.LogMessage("Initializing dispatchGate Job DLL version {0} ({1})", _
                                           DispatchGateJobLogging.LogSeverity.Useful, _
                                           My.Application.Info.Version.ToString, _
-                                          System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                                          System.Reflection.MethodBase.GetCurrentMethod.Name)
 
         If Not String.IsNullOrEmpty(dispatcherOleDbConnString) AndAlso _
             Not String.IsNullOrEmpty(acardalibOleDbConnString) Then
@@ -94,12 +94,12 @@ Public Class DispatchGateJob
                 DispatchGateJobLogging.LogMessage("Dispatcher database connection {0} ({1})", _
                                               DispatchGateJobLogging.LogSeverity.Useful, _
                                               MaskPassword(DispatchGateJobDataManager.Instance.DispatcherConnString), _
-                                              System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                                              System.Reflection.MethodBase.GetCurrentMethod.Name)
 
                 DispatchGateJobLogging.LogMessage("ZenveraLib database connection {0} ({1})", _
                                           DispatchGateJobLogging.LogSeverity.Useful, _
                                           MaskPassword(DispatchGateJobDataManager.Instance.AcardaLibConnString), _
-                                          System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                                          System.Reflection.MethodBase.GetCurrentMethod.Name)
             Else
                 'throw exception
                 Throw New dispatchGate. _
@@ -163,7 +163,7 @@ Public Class DispatchGateJob
             DispatchGateJobLogging.ClearLog()
             DispatchGateJobLogging.LogMessage("Job xml [{1}] ({0})", _
                                           DispatchGateJobLogging.LogSeverity.Verbose, _
-                                          System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, _
+                                          System.Reflection.MethodBase.GetCurrentMethod.Name, _
                                           jobXml)
             ' A null jobXml throws here and comes back as a Failed reply.
             Dim textReader As New System.IO.StringReader(jobXml)

@@ -123,7 +123,7 @@ Friend Class DispatchGateJobDataManager
                     '   so we try first to validate client with original client RID and bail if it fails
                     client = GetClientDetailsByClientRID(dgJob.jobClientRID)
                     If (client Is Nothing) Then
-                        DispatchGateJobLogging.LogMessage("Getting client by clientRID [{1}] returned no result proceeding to check account number ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobClientRID)
+                        DispatchGateJobLogging.LogMessage("Getting client by clientRID [{1}] returned no result proceeding to check account number ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobClientRID)
                         ' The caller's RID names no client, so step 5 takes the resolved client's.
                         dgJob.jobClientRID = 0
                     End If
@@ -146,7 +146,7 @@ Friend Class DispatchGateJobDataManager
                             Else
                                 'ALready confirmed its OK to allow a missing client
                                 client = New DispatchGateClient
-                                DispatchGateJobLogging.LogMessage("Allow missing account number [{0}] ({1})", DispatchGateJobLogging.LogSeverity.Information, dgJob.jobAccountNumber, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                                DispatchGateJobLogging.LogMessage("Allow missing account number [{0}] ({1})", DispatchGateJobLogging.LogSeverity.Information, dgJob.jobAccountNumber, System.Reflection.MethodBase.GetCurrentMethod.Name)
                             End If
                         Else
                             'Client was found by account number
@@ -162,7 +162,7 @@ Friend Class DispatchGateJobDataManager
                                 Else
                                     'ALready confirmed its OK to allow a missing client
                                     client = New DispatchGateClient
-                                    DispatchGateJobLogging.LogMessage("Allow missing payment by client [{0}] ({1})", DispatchGateJobLogging.LogSeverity.Information, dgJob.jobPaymentBy, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                                    DispatchGateJobLogging.LogMessage("Allow missing payment by client [{0}] ({1})", DispatchGateJobLogging.LogSeverity.Information, dgJob.jobPaymentBy, System.Reflection.MethodBase.GetCurrentMethod.Name)
                                 End If
                             Else
                                 'Client was found by name
@@ -170,11 +170,11 @@ Friend Class DispatchGateJobDataManager
                         Else
                             'No payment by was supplied
                             If (dgJob.AllowBlankClient = False) Then
-                                DispatchGateJobLogging.LogMessage("Out of here! ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                                DispatchGateJobLogging.LogMessage("Out of here! ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name)
                                 Return New DGJobReply(DGJobResult.MissingPaymentBy, String.Format("Payment by client was null or empty"))
                             Else
                                 client = New DispatchGateClient
-                                DispatchGateJobLogging.LogMessage("Allow blank account number and blank payment by client ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                                DispatchGateJobLogging.LogMessage("Allow blank account number and blank payment by client ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name)
                             End If
                         End If
                     End If
@@ -183,7 +183,7 @@ Friend Class DispatchGateJobDataManager
                 End If
 
                 'Record chosen client data 
-                DispatchGateJobLogging.LogMessage("Client RID [{1}] account number [{2}] company name [{3}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, client.cliClientRID, client.cliAccountNumber, client.cliCompany)
+                DispatchGateJobLogging.LogMessage("Client RID [{1}] account number [{2}] company name [{3}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, client.cliClientRID, client.cliAccountNumber, client.cliCompany)
 
 
                 '============================================================================================
@@ -192,10 +192,10 @@ Friend Class DispatchGateJobDataManager
                 ' GetNextJobNumber signals failure with -1, -2 or -3, so any value of 0 or less is
                 ' treated as failure.
                 If (dgJob.jobJobNumber <= 0) Then
-                    DispatchGateJobLogging.LogMessage("Unable to get a valid next job number ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                    DispatchGateJobLogging.LogMessage("Unable to get a valid next job number ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name)
                     Return New DGJobReply(DGJobResult.FailedGetJobNumber, "Failed to get the next available job number")
                 Else
-                    DispatchGateJobLogging.LogMessage("Job job number [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobJobNumber)
+                    DispatchGateJobLogging.LogMessage("Job job number [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobJobNumber)
                 End If
 
                 '============================================================================================
@@ -204,7 +204,7 @@ Friend Class DispatchGateJobDataManager
                 If (String.IsNullOrEmpty(dgJob.jobPaymentBy)) Then
                     dgJob.jobPaymentBy = client.cliCompany
                 End If
-                DispatchGateJobLogging.LogMessage("Job payment by [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobPaymentBy)
+                DispatchGateJobLogging.LogMessage("Job payment by [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobPaymentBy)
 
 
                 '============================================================================================
@@ -213,7 +213,7 @@ Friend Class DispatchGateJobDataManager
                     'Force email status to pending send since its not set and client wants us to send
                     dgJob.jobEmailStatus = DispatchGateEnums.EmailStatus.SendEmail
                 End If
-                DispatchGateJobLogging.LogMessage("Job email status [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, System.Enum.Parse(GetType(DispatchGateEnums.EmailStatus), dgJob.jobEmailStatus.ToString).ToString)
+                DispatchGateJobLogging.LogMessage("Job email status [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, System.Enum.Parse(GetType(DispatchGateEnums.EmailStatus), dgJob.jobEmailStatus.ToString).ToString)
 
 
                 '============================================================================================
@@ -222,13 +222,13 @@ Friend Class DispatchGateJobDataManager
                 If (dgJob.jobClientRID.Equals(0)) Then
                     dgJob.jobClientRID = client.cliClientRID
                 End If
-                DispatchGateJobLogging.LogMessage("Job client RID [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobClientRID)
+                DispatchGateJobLogging.LogMessage("Job client RID [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobClientRID)
 
                 '============================================================================================
                 '5. TRY GET AND SET OPTIONS
                 Dim options As DispatchGateOptions = GetOptions()
                 If (options Is Nothing) Then
-                    DispatchGateJobLogging.LogMessage("Unable to get options ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                    DispatchGateJobLogging.LogMessage("Unable to get options ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name)
                     Return New DGJobReply(DGJobResult.NoOptions, "Failed to get options")
                 End If
 
@@ -258,7 +258,7 @@ Friend Class DispatchGateJobDataManager
                             dgJob.jobFromPostCode = client.cliPostCode1
                             dgJob.jobFromState = client.cliState1
                             emailAddress = client.cliEmail
-                            DispatchGateJobLogging.LogMessage("Copied client RID [{1}] details to [From] address fields ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, client.cliClientRID)
+                            DispatchGateJobLogging.LogMessage("Copied client RID [{1}] details to [From] address fields ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, client.cliClientRID)
                         End If
                     Case DispatchGateEnums.ClientSource.ToClient
                         If (String.IsNullOrEmpty(dgJob.jobToAddressLine1) AndAlso String.IsNullOrEmpty(dgJob.jobToAddressLine2) AndAlso String.IsNullOrEmpty(dgJob.jobToCity) AndAlso String.IsNullOrEmpty(dgJob.jobToClient) AndAlso String.IsNullOrEmpty(dgJob.jobToContactMob) AndAlso String.IsNullOrEmpty(dgJob.jobToContactName) AndAlso String.IsNullOrEmpty(dgJob.jobToContactTel) AndAlso String.IsNullOrEmpty(dgJob.jobToSuburb) AndAlso String.IsNullOrEmpty(dgJob.jobToCountry) AndAlso String.IsNullOrEmpty(dgJob.jobToPostCode) AndAlso String.IsNullOrEmpty(dgJob.jobToState)) Then
@@ -275,7 +275,7 @@ Friend Class DispatchGateJobDataManager
                             dgJob.jobToPostCode = client.cliPostCode1
                             dgJob.jobToState = client.cliState1
                             emailAddress = client.cliEmail
-                            DispatchGateJobLogging.LogMessage("Copied client RID [{1}] details to [To] address fields ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, client.cliClientRID)
+                            DispatchGateJobLogging.LogMessage("Copied client RID [{1}] details to [To] address fields ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, client.cliClientRID)
                         End If
                     Case Else
                         'Nothing - It should never get here
@@ -294,14 +294,14 @@ Friend Class DispatchGateJobDataManager
                         Case Else
                             dgJob.jobEmailAddress = String.Empty
                     End Select
-                    DispatchGateJobLogging.LogMessage("Job email address [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobEmailAddress)
+                    DispatchGateJobLogging.LogMessage("Job email address [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobEmailAddress)
                 End If
 
                 '============================================================================================
                 '8. AUTO ADD CLIENT ADDRESS TO NOTES
                 If (options.optClientsDetailsToNotes = True AndAlso String.IsNullOrEmpty(dgJob.jobNotes)) Then
                     dgJob.jobNotes = client.FullAddress
-                    DispatchGateJobLogging.LogMessage("Copied client RID [{1}] details to [Job Notes] field ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, client.cliClientRID)
+                    DispatchGateJobLogging.LogMessage("Copied client RID [{1}] details to [Job Notes] field ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, client.cliClientRID)
                 End If
 
                 '============================================================================================
@@ -310,10 +310,10 @@ Friend Class DispatchGateJobDataManager
                     Select Case options.optFullAddress
                         Case DispatchGateEnums.ClientSource.FromClient
                             dgJob.jobSiteAddress = dgJob.FromAddress.Trim
-                            DispatchGateJobLogging.LogMessage("Copied [From] address details to [Site Address] field ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                            DispatchGateJobLogging.LogMessage("Copied [From] address details to [Site Address] field ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name)
                         Case DispatchGateEnums.ClientSource.ToClient
                             dgJob.jobSiteAddress = dgJob.ToAddress.Trim
-                            DispatchGateJobLogging.LogMessage("Copied [To] address details to [Site Address] field ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                            DispatchGateJobLogging.LogMessage("Copied [To] address details to [Site Address] field ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name)
                         Case Else
                             'Nothing
                     End Select
@@ -329,7 +329,7 @@ Friend Class DispatchGateJobDataManager
                     Case Else
                         dgJob.jobZonRID = 0
                 End Select
-                DispatchGateJobLogging.LogMessage("Job zone RID [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobZonRID)
+                DispatchGateJobLogging.LogMessage("Job zone RID [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobZonRID)
 
                 '============================================================================================
                 '11. COST
@@ -341,7 +341,7 @@ Friend Class DispatchGateJobDataManager
                         dgJob.jobCost = GetCost(dgJob.jobClientRID, dgJob.jobType)
                     End If
                 End If
-                DispatchGateJobLogging.LogMessage("Job cost [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobCost.ToString("G"))
+                DispatchGateJobLogging.LogMessage("Job cost [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobCost.ToString("G"))
 
                 '============================================================================================
                 '12. REQUIRED TIME
@@ -352,7 +352,7 @@ Friend Class DispatchGateJobDataManager
                     If (responseTimeMins > 0) Then
                         dgJob.jobDTRequired = currentDate.AddMinutes(responseTimeMins)
                     End If
-                    DispatchGateJobLogging.LogMessage("Job response time [{1}] date required [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, responseTimeMins, dgJob.jobDTRequired.GetValueOrDefault().ToString("s"))
+                    DispatchGateJobLogging.LogMessage("Job response time [{1}] date required [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, responseTimeMins, dgJob.jobDTRequired.GetValueOrDefault().ToString("s"))
                 End If
 
                 '============================================================================================
@@ -376,7 +376,7 @@ Friend Class DispatchGateJobDataManager
                     ' Example: required 09:45 with a lead of 20 gives 09:25. A lead of 0 makes
                     ' dispatch equal required, and the result may fall before now.
                     dgJob.jobDTDispatch = dgJob.jobDTRequired.GetValueOrDefault(currentDate).AddMinutes(-leadTimeMins)
-                    DispatchGateJobLogging.LogMessage("Job lead time [{1}] date dispatch [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, leadTimeMins, dgJob.jobDTDispatch.GetValueOrDefault().ToString("s"))
+                    DispatchGateJobLogging.LogMessage("Job lead time [{1}] date dispatch [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, leadTimeMins, dgJob.jobDTDispatch.GetValueOrDefault().ToString("s"))
                 End If
 
                 '============================================================================================
@@ -394,7 +394,7 @@ Friend Class DispatchGateJobDataManager
                         dgJob.jobSusRID = DispatchGateEnums.JobStatus.Dispatch
 
                 End Select
-                DispatchGateJobLogging.LogMessage("Job vehicle [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobVehicle)
+                DispatchGateJobLogging.LogMessage("Job vehicle [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobVehicle)
 
                 '============================================================================================
                 '14a. SET JOB STATUS
@@ -413,7 +413,7 @@ Friend Class DispatchGateJobDataManager
                         dgJob.jobDTPendingDispatch = dgJob.jobDTNewJob
                 End Select
 
-                DispatchGateJobLogging.LogMessage("Job status [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, System.Enum.Parse(GetType(DispatchGateEnums.JobStatus), dgJob.jobSusRID.ToString).ToString)
+                DispatchGateJobLogging.LogMessage("Job status [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, System.Enum.Parse(GetType(DispatchGateEnums.JobStatus), dgJob.jobSusRID.ToString).ToString)
 
                 '============================================================================================
                 '15. DURATION MINS
@@ -426,13 +426,13 @@ Friend Class DispatchGateJobDataManager
                         dgJob.jobDTEndTime = dgJob.jobDTRequired.GetValueOrDefault(currentDate).AddMinutes(options.optJobDuration)
                     End If
                 End If
-                DispatchGateJobLogging.LogMessage("Job duration [{1}] options default duration [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.Duration, options.optJobDuration)
+                DispatchGateJobLogging.LogMessage("Job duration [{1}] options default duration [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.Duration, options.optJobDuration)
 
                 'The job end time cannot be < than the job required time so if it is fix it
                 If (dgJob.jobDTEndTime.GetValueOrDefault() < dgJob.jobDTRequired.GetValueOrDefault) Then
                     dgJob.jobDTEndTime = dgJob.jobDTRequired
                 End If
-                DispatchGateJobLogging.LogMessage("Job required time [{1}] end time [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobDTRequired.GetValueOrDefault().ToString("s"), dgJob.jobDTEndTime.GetValueOrDefault().ToString("s"))
+                DispatchGateJobLogging.LogMessage("Job required time [{1}] end time [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobDTRequired.GetValueOrDefault().ToString("s"), dgJob.jobDTEndTime.GetValueOrDefault().ToString("s"))
 
                 '============================================================================================
                 '16. AUTO WARNINGS
@@ -451,7 +451,7 @@ Friend Class DispatchGateJobDataManager
                 If (dgJob.jobDispatchCentreRID < options.DispatchCentreLockId) Then
                     dgJob.jobDispatchCentreRID = options.DispatchCentreLockId
                 End If
-                DispatchGateJobLogging.LogMessage("Job dispatch centre [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobDispatchCentreRID)
+                DispatchGateJobLogging.LogMessage("Job dispatch centre [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobDispatchCentreRID)
 
                 '============================================================================================
                 ' Kept across retries, so a retry after the insert succeeded does not insert again.
@@ -485,10 +485,10 @@ Friend Class DispatchGateJobDataManager
                                         ' has already succeeded, so the reply is still Success.
                                         Try
                                             If (statusHistoryTableAdapter.Insert(dgJob.jobJobRID, dgJob.jobSusRID, currentDate, modDispatchGateUtilities.FormatMax("{0} created new job", 255, m_UserName)) <= 0) Then
-                                                DispatchGateJobLogging.LogMessage("Failed to insert status history for job RID [{1}] job number [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobJobRID, dgJob.jobJobNumber)
+                                                DispatchGateJobLogging.LogMessage("Failed to insert status history for job RID [{1}] job number [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobJobRID, dgJob.jobJobNumber)
                                             End If
                                         Catch ex As Exception
-                                            DispatchGateJobLogging.LogMessage("Error occurred inserting status history [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, ex.Message)
+                                            DispatchGateJobLogging.LogMessage("Error occurred inserting status history [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, ex.Message)
                                         End Try
                                     End Using
                                 Else
@@ -498,11 +498,11 @@ Friend Class DispatchGateJobDataManager
                                 Return New DGJobReply(DGJobResult.Failed, "Failed to insert new job record into database")
                             End If
                         End Using
-                        DispatchGateJobLogging.LogMessage("Job created successful for job RID [{1}] job number [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dgJob.jobJobRID, dgJob.jobJobNumber)
+                        DispatchGateJobLogging.LogMessage("Job created successful for job RID [{1}] job number [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dgJob.jobJobRID, dgJob.jobJobNumber)
                         Return New DGJobReply(DGJobResult.Success, String.Empty)
                     Catch ex As Exception
                         retryCount += 1
-                        If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                        If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                             Continue Do
                         Else
                             Return New DGJobReply(DGJobResult.Failed, "Failed to insert new job record into database")
@@ -534,7 +534,7 @@ Friend Class DispatchGateJobDataManager
                     Exit Do
                 Catch ex As Exception
                     retryCount += 1
-                    If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                    If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                         Continue Do
                     Else
                         Throw New DispatchGateJobException(DGJErrorCode.DataError, "Failed retrieving job record from database", ex)
@@ -624,10 +624,10 @@ Friend Class DispatchGateJobDataManager
                                                 statusHistoryTableAdapter.Connection = DispatcherConn
                                                 Try
                                                     If (statusHistoryTableAdapter.Insert(.jobJobRID, .jobSusRID, currentDate, modDispatchGateUtilities.FormatMax("{0} updated status", 255, m_UserName)) <= 0) Then
-                                                        DispatchGateJobLogging.LogMessage("Failed to insert status history for updated job RID [{1}] job number [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, .jobJobRID, .jobJobNumber)
+                                                        DispatchGateJobLogging.LogMessage("Failed to insert status history for updated job RID [{1}] job number [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, .jobJobRID, .jobJobNumber)
                                                     End If
                                                 Catch ex As Exception
-                                                    DispatchGateJobLogging.LogMessage("Error occurred inserting status history [{1}] for updated job RID [{2}] job number [{3}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, ex.Message, .jobJobRID, .jobJobNumber)
+                                                    DispatchGateJobLogging.LogMessage("Error occurred inserting status history [{1}] for updated job RID [{2}] job number [{3}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, ex.Message, .jobJobRID, .jobJobNumber)
                                                 End Try
                                             End Using
                                         End If
@@ -638,11 +638,11 @@ Friend Class DispatchGateJobDataManager
                                     Return New DGJobReply(DGJobResult.Failed, "Failed to update job record into database")
                                 End If
                             End Using
-                            DispatchGateJobLogging.LogMessage("Job update successful for job RID [{1}] job number [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, .jobJobRID, .jobJobNumber)
+                            DispatchGateJobLogging.LogMessage("Job update successful for job RID [{1}] job number [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, .jobJobRID, .jobJobNumber)
                             Return New DGJobReply(DGJobResult.Success, String.Empty)
                         Catch ex As Exception
                             retryCount += 1
-                            If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                            If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                                 Continue Do
                             Else
                                 Return New DGJobReply(DGJobResult.Failed, "Failed to update job record into database")
@@ -680,7 +680,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving client details by account number", ex)
@@ -705,7 +705,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving client details by company", ex)
@@ -730,7 +730,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving client details by record index", ex)
@@ -771,10 +771,10 @@ Friend Class DispatchGateJobDataManager
                 Exit Do
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
-                    DispatchGateJobLogging.LogMessage("Error thrown getting next job number [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, ex.Message)
+                    DispatchGateJobLogging.LogMessage("Error thrown getting next job number [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, ex.Message)
                     jobNumber = -3
                     Exit Do
                 End If
@@ -814,7 +814,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving options", ex)
@@ -849,7 +849,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving acarda field source", ex)
@@ -882,7 +882,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving zone from client RID", ex)
@@ -938,7 +938,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving client cost", ex)
@@ -968,7 +968,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving default cost", ex)
@@ -1002,7 +1002,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving response time", ex)
@@ -1037,7 +1037,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving lead time", ex)
@@ -1071,14 +1071,14 @@ Friend Class DispatchGateJobDataManager
                                     If (Not dr.IsvehScannerIDNull AndAlso Not String.IsNullOrEmpty(dr.vehScannerID.Trim)) Then
                                         Return True
                                     Else
-                                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no scannerII ID set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, vehicle)
+                                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no scannerII ID set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, vehicle)
                                         Return False
                                     End If
                                 Case DispatchGateEnums.VehicleEngineType.EMail
                                     If (Not dr.IsvehEmailNull AndAlso Not String.IsNullOrEmpty(dr.vehEmail.Trim)) Then
                                         Return True
                                     Else
-                                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no email address set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, vehicle)
+                                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no email address set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, vehicle)
                                         Return False
                                     End If
 
@@ -1086,46 +1086,46 @@ Friend Class DispatchGateJobDataManager
                                     If (Not dr.IsvehTerminalIDNull AndAlso dr.vehTerminalID > 0) Then
                                         Return True
                                     Else
-                                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no terminal ID set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, vehicle)
+                                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no terminal ID set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, vehicle)
                                         Return False
                                     End If
                                 Case DispatchGateEnums.VehicleEngineType.ScannerIII
                                     If (Not dr.IsvehScannerIDNull AndAlso Not String.IsNullOrEmpty(dr.vehScannerID.Trim)) Then
                                         Return True
                                     Else
-                                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no scanner ID set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, vehicle)
+                                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no scanner ID set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, vehicle)
                                         Return False
                                     End If
                                 Case DispatchGateEnums.VehicleEngineType.SMS
                                     If (Not dr.IsvehMobileNull AndAlso Not String.IsNullOrEmpty(dr.vehMobile.Trim)) Then
                                         Return True
                                     Else
-                                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no mobile number set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, vehicle)
+                                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no mobile number set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, vehicle)
                                         Return False
                                     End If
                                 Case DispatchGateEnums.VehicleEngineType.None
-                                    DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no engine type set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, vehicle)
+                                    DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no engine type set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, vehicle)
                                     Return False
 
                                 Case Else
                                     'Engine type value returned that has no matching constant
-                                    DispatchGateJobLogging.LogMessage("Vehicle [{1}] has an unknown engine type [{2}] set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, vehicle, dr.vehEngineType)
+                                    DispatchGateJobLogging.LogMessage("Vehicle [{1}] has an unknown engine type [{2}] set ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, vehicle, dr.vehEngineType)
                                     Return False
                             End Select
                         Else
                             'Need to establish what engine type a vehicle has
-                            DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a null engine type ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, vehicle)
+                            DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a null engine type ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, vehicle)
                             Return False
                         End If
                     Else
                         'No dr.row returned for the vehicle
-                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no data record ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, vehicle)
+                        DispatchGateJobLogging.LogMessage("Vehicle [{1}] has a no data record ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, vehicle)
                         Return False
                     End If
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving vehicle has device", ex)
@@ -1141,7 +1141,7 @@ Friend Class DispatchGateJobDataManager
     ''' </summary>
     Private Sub GetAndSetWarningsText(ByVal searchFieldName As String, ByVal targetFieldName As String, ByVal searchPrecision As Double)
         If (Not String.IsNullOrEmpty(searchFieldName) AndAlso Not String.IsNullOrEmpty(targetFieldName)) Then
-            DispatchGateJobLogging.LogMessage("Getting warnings for field name [{1}] with precision [{2}] to target field [{3}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString(), searchFieldName, searchPrecision, targetFieldName)
+            DispatchGateJobLogging.LogMessage("Getting warnings for field name [{1}] with precision [{2}] to target field [{3}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, searchFieldName, searchPrecision, targetFieldName)
 
             Dim warningSearchText As String = GetWarningSearchText(searchFieldName)
             If (Not String.IsNullOrEmpty(warningSearchText)) Then
@@ -1153,7 +1153,7 @@ Friend Class DispatchGateJobDataManager
                 End If
             End If
         Else
-            DispatchGateJobLogging.LogMessage("Use warnings [True] but null or empty searchFieldName or targetFieldName ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString())
+            DispatchGateJobLogging.LogMessage("Use warnings [True] but null or empty searchFieldName or targetFieldName ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name)
         End If
     End Sub
 
@@ -1168,22 +1168,22 @@ Friend Class DispatchGateJobDataManager
                     ' The value is used through ToString, so non-string properties such as numbers
                     ' can also serve as the search field.
                     If (oSearchFieldValue IsNot Nothing AndAlso Not String.IsNullOrEmpty(oSearchFieldValue.ToString())) Then
-                        DispatchGateJobLogging.LogMessage("Get warning for search field [{1}] search text [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, searchFieldName, oSearchFieldValue.ToString())
+                        DispatchGateJobLogging.LogMessage("Get warning for search field [{1}] search text [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, searchFieldName, oSearchFieldValue.ToString())
                         Return oSearchFieldValue.ToString()
                     Else
-                        DispatchGateJobLogging.LogMessage("Get warning for search field [{1}] returned null of empty search text ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, searchFieldName)
+                        DispatchGateJobLogging.LogMessage("Get warning for search field [{1}] returned null of empty search text ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, searchFieldName)
                         Return String.Empty
                     End If
                 Else
-                    DispatchGateJobLogging.LogMessage("Get warning search text failed for search field [{1}] CanRead [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, searchFieldName, searchFieldPropertyInfo.CanRead)
+                    DispatchGateJobLogging.LogMessage("Get warning search text failed for search field [{1}] CanRead [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, searchFieldName, searchFieldPropertyInfo.CanRead)
                     Return String.Empty
                 End If
             Else
-                DispatchGateJobLogging.LogMessage("Get warning search text failed for search field [{1}] property info is nothing ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, searchFieldName)
+                DispatchGateJobLogging.LogMessage("Get warning search text failed for search field [{1}] property info is nothing ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, searchFieldName)
                 Return String.Empty
             End If
         Else
-            DispatchGateJobLogging.LogMessage("Get warning search text failed null or empty search field ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString())
+            DispatchGateJobLogging.LogMessage("Get warning search text failed null or empty search field ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name)
             Return String.Empty
         End If
     End Function
@@ -1206,7 +1206,7 @@ Friend Class DispatchGateJobDataManager
                 Try
                     'Retrieve all warnings 
                     If (searchPrecision.Equals(100)) Then
-                        DispatchGateJobLogging.LogMessage("Getting warnings for exact match to [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, searchText)
+                        DispatchGateJobLogging.LogMessage("Getting warnings for exact match to [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, searchText)
                         ta.FillBySearchText(dt, searchText)
                     Else
                         ' The LIKE pattern wraps a few letters of the normalised text in %, so the
@@ -1214,13 +1214,13 @@ Friend Class DispatchGateJobDataManager
                         ' filtering. Example: a 10-character normalised value starting "MAIN"
                         ' becomes "%MAI%".
                         Dim likeSearchText As String = String.Format("%{0}%", GetFirstFourAlphaChars(LetterPairSimilarity.ToUpperAndReplaceWithAbbrev(searchText)))
-                        DispatchGateJobLogging.LogMessage("Getting warnings for like match to [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, likeSearchText)
+                        DispatchGateJobLogging.LogMessage("Getting warnings for like match to [{1}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, likeSearchText)
                         ta.FillByLikeSearchText(dt, likeSearchText)
                     End If
                     Exit Do
                 Catch ex As Exception
                     retryCount += 1
-                    If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                    If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                         Continue Do
                     Else
                         ' When retries run out, no exception escapes and the job goes ahead with
@@ -1231,7 +1231,7 @@ Friend Class DispatchGateJobDataManager
             Loop
 
             If (dt.Rows.Count > 0) Then
-                DispatchGateJobLogging.LogMessage("Comparing [{1}] warning records ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, dt.Rows.Count)
+                DispatchGateJobLogging.LogMessage("Comparing [{1}] warning records ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dt.Rows.Count)
                 Dim warnings As New List(Of Lorrinix.dispatchGate.DispatchGateJobDataManager.WarningMessage)
                 ' Loop over the rows and do similarity matches against each message and see if we get over the precision threshold
                 For Each dr As DispatcherDS.WarningsRow In dt
@@ -1240,7 +1240,7 @@ Friend Class DispatchGateJobDataManager
                         ' text used for the LIKE query.
                         Dim matchPrecision As Double = LetterPairSimilarity.CompareStrings(searchText, dr.wrnSearchText.Trim)
                         If (matchPrecision >= searchPrecision) Then
-                            DispatchGateJobLogging.LogMessage("Comparing strings [{1}] [{2}] precision match [{3}]% ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, searchText, dr.wrnSearchText.Trim, matchPrecision.ToString("F"))
+                            DispatchGateJobLogging.LogMessage("Comparing strings [{1}] [{2}] precision match [{3}]% ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, searchText, dr.wrnSearchText.Trim, matchPrecision.ToString("F"))
                             warnings.Add(New DispatchGateJobDataManager.WarningMessage(matchPrecision, dr.wrnSearchText.Trim, dr.wrnMessage.Trim))
                         End If
                     End If
@@ -1270,15 +1270,15 @@ Friend Class DispatchGateJobDataManager
                 If (targetFieldPropertyInfo.CanWrite = True AndAlso targetFieldPropertyInfo.PropertyType.Equals(GetType(System.String))) Then
                     'Do the set on the target field
                     targetFieldPropertyInfo.SetValue(dgJob, warningText, Nothing)
-                    DispatchGateJobLogging.LogMessage("Set warning for target field [{1}] to warning text [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, targetFieldName, warningText)
+                    DispatchGateJobLogging.LogMessage("Set warning for target field [{1}] to warning text [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, targetFieldName, warningText)
                 Else
-                    DispatchGateJobLogging.LogMessage("Set warning failed for target field [{1}] CanWrite [{2}] property type [{3}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, targetFieldName, targetFieldPropertyInfo.CanWrite, targetFieldPropertyInfo.PropertyType.ToString)
+                    DispatchGateJobLogging.LogMessage("Set warning failed for target field [{1}] CanWrite [{2}] property type [{3}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, targetFieldName, targetFieldPropertyInfo.CanWrite, targetFieldPropertyInfo.PropertyType.ToString)
                 End If
             Else
-                DispatchGateJobLogging.LogMessage("Set warning failed for target field [{1}] property info is nothing ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, targetFieldName)
+                DispatchGateJobLogging.LogMessage("Set warning failed for target field [{1}] property info is nothing ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, targetFieldName)
             End If
         Else
-            DispatchGateJobLogging.LogMessage("Set warning failed null or empty target field [{1}] or warning text [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, targetFieldName, warningText)
+            DispatchGateJobLogging.LogMessage("Set warning failed null or empty target field [{1}] or warning text [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Fault, System.Reflection.MethodBase.GetCurrentMethod.Name, targetFieldName, warningText)
         End If
     End Sub
 
@@ -1340,7 +1340,7 @@ Friend Class DispatchGateJobDataManager
                     Exit Do
                 Catch ex As Exception
                     retryCount += 1
-                    If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                    If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                         Continue Do
                     Else
                         Throw New DispatchGateJobException(DGJErrorCode.DataError, "Failed retrieving job status record from database", ex)
@@ -1361,10 +1361,10 @@ Friend Class DispatchGateJobDataManager
             Try
                 Dim client As DispatchGateClient = GetClientDetailsByAccount(accountNumber)
                 If (client IsNot Nothing) Then
-                    DispatchGateJobLogging.LogMessage("Client account number [{1}] client RID [{2}] company name [{3}] is valid ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, accountNumber, client.cliClientRID, client.cliCompany)
+                    DispatchGateJobLogging.LogMessage("Client account number [{1}] client RID [{2}] company name [{3}] is valid ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, accountNumber, client.cliClientRID, client.cliCompany)
                     isValid = True
                 Else
-                    DispatchGateJobLogging.LogMessage("Client account number [{1}] does not exist ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, accountNumber)
+                    DispatchGateJobLogging.LogMessage("Client account number [{1}] does not exist ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, accountNumber)
                 End If
             Catch ex As Exception
                 Throw New DispatchGateJobException(DGJErrorCode.DataError, "Failed retrieving client data from database", ex)
@@ -1402,7 +1402,7 @@ Friend Class DispatchGateJobDataManager
                 End Using
             Catch ex As Exception
                 retryCount += 1
-                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryCount)) Then
+                If (modDatabaseErrorHandler.HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name, retryCount)) Then
                     Continue Do
                 Else
                     Throw New DispatchGateJobException(DGJErrorCode.DataError, "Error retrieving dispatch centre", ex)

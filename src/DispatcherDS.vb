@@ -518,7 +518,7 @@ Partial Class DispatcherDS
                 ' The error is wrapped with DGJErrorCode.DataError and the name of this method,
                 ' SyncJobsRecordData, taken at run time. The original exception is kept as the
                 ' inner exception, so its type and stack survive.
-                Throw New DispatchGateJobException(DGJErrorCode.DataError, Reflection.MethodBase.GetCurrentMethod.Name.ToString, ex)
+                Throw New DispatchGateJobException(DGJErrorCode.DataError, Reflection.MethodBase.GetCurrentMethod.Name, ex)
             End Try
         End Sub
 #End Region

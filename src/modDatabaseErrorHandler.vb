@@ -155,7 +155,7 @@ Module modDatabaseErrorHandler
 
                 ' An exception raised while classifying or sleeping ends in False. The caller
                 ' stops retrying instead of receiving a second exception.
-                DispatchGateJobLogging.LogMessage("Unexpect exception occurred [{1} - {2}] was the calling method ({0})", DispatchGateJobLogging.LogSeverity.Report, MethodInfo.GetCurrentMethod().Name.ToString(), methodName, ex.Message)
+                DispatchGateJobLogging.LogMessage("Unexpect exception occurred [{1} - {2}] was the calling method ({0})", DispatchGateJobLogging.LogSeverity.Report, MethodInfo.GetCurrentMethod().Name, methodName, ex.Message)
 
                 Return False
 
@@ -164,7 +164,7 @@ Module modDatabaseErrorHandler
         Else
 
             ' A null exception is logged and treated as not retryable.
-            DispatchGateJobLogging.LogMessage("Handled exception called from [{1}] but exception was nothing ({0})", DispatchGateJobLogging.LogSeverity.Report, MethodInfo.GetCurrentMethod().Name.ToString(), methodName)
+            DispatchGateJobLogging.LogMessage("Handled exception called from [{1}] but exception was nothing ({0})", DispatchGateJobLogging.LogSeverity.Report, MethodInfo.GetCurrentMethod().Name, methodName)
 
         End If
 
