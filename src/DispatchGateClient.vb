@@ -549,38 +549,36 @@ Imports System.Text
     <Xml.Serialization.XmlIgnore()> Public ReadOnly Property Address As String
         Get
             Dim sb As New StringBuilder
-            Dim rv As String
-            Dim c As String = String.Empty
+            Dim separator As String = String.Empty
 
             ' Trim is called on the field itself, so this relies on the field not being
             ' Nothing.
             If Not String.IsNullOrEmpty(m_cliPhysicalAddress1.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliPhysicalAddress1.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliPhysicalAddress1.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(m_cliPhysicalAddress2.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliPhysicalAddress2.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliPhysicalAddress2.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(m_cliSuburb1.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliSuburb1.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliSuburb1.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(m_cliPhysicalCity.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliPhysicalCity.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliPhysicalCity.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(m_cliPostCode1.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliPostCode1.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliPostCode1.Trim)
+                separator = ", "
             End If
 
-            rv = sb.ToString.Trim
-            Return rv
+            Return sb.ToString.Trim
         End Get
     End Property
     ''' <summary>
@@ -590,42 +588,41 @@ Imports System.Text
     <Xml.Serialization.XmlIgnore()> Public ReadOnly Property FullAddress As String
         Get
             Dim sb As New StringBuilder
-            Dim c As String = String.Empty
+            Dim separator As String = String.Empty
 
             ' Like the address parts, the company field must not be Nothing here, since Trim
             ' is called on it directly.
             If Not String.IsNullOrEmpty(m_cliCompany.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliCompany.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliCompany.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(m_cliPhysicalAddress1.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliPhysicalAddress1.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliPhysicalAddress1.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(m_cliPhysicalAddress2.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliPhysicalAddress2.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliPhysicalAddress2.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(m_cliSuburb1.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliSuburb1.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliSuburb1.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(m_cliPhysicalCity.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliPhysicalCity.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliPhysicalCity.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(m_cliPostCode1.Trim) Then
-                sb.AppendFormat("{0}{1}", c, m_cliPostCode1.Trim)
-                c = ", "
+                sb.AppendFormat("{0}{1}", separator, m_cliPostCode1.Trim)
+                separator = ", "
             End If
 
-            Dim rv As String = sb.ToString.Trim
-            Return rv
+            Return sb.ToString.Trim
         End Get
     End Property
 

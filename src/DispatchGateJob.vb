@@ -213,7 +213,7 @@ Public Class DispatchGateJob
 
         DispatchGateJobDataManager.Instance.UserName = userName
 
-        Return Getjob(jobNumber)
+        Return Me.GetJob(jobNumber)
     End Function
 
     Public Function GetJob(ByVal jobNumber As Integer) As DispatchGateJobRecord

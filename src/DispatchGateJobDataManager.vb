@@ -464,15 +464,15 @@ Friend Class DispatchGateJobDataManager
                             jobsTableAdapter.Connection = DispatcherConn
 
                             'Add record to the db and update it with the tables values
-                            Dim dsJobs As New DispatcherDS.JobsDataTable
+                            Dim dtJobs As New DispatcherDS.JobsDataTable
                             Dim dtRowJobs As DispatcherDS.JobsRow
-                            dtRowJobs = dsJobs.NewJobsRow()
+                            dtRowJobs = dtJobs.NewJobsRow()
                             ' The row is added before its values are synced. Update then sees it
                             ' in the Added state and issues an insert.
-                            dsJobs.AddJobsRow(dtRowJobs)
+                            dtJobs.AddJobsRow(dtRowJobs)
                             dtRowJobs.SyncJobsRecordData(dgJob)
 
-                            If (rowsCount = 0) Then rowsCount = jobsTableAdapter.Update(dsJobs)
+                            If (rowsCount = 0) Then rowsCount = jobsTableAdapter.Update(dtJobs)
                             If (rowsCount > 0) Then
                                 ' The new RID is read back by job number, which the Lock counter
                                 ' makes distinct for each job added through this code.
@@ -568,11 +568,11 @@ Friend Class DispatchGateJobDataManager
 
                                 jobsTableAdapter.Connection = DispatcherConn
 
-                                Dim dsJobs As New DispatcherDS.JobsDataTable
-                                jobsTableAdapter.FillByJobRID(dsJobs, .jobJobRID)
-                                If (dsJobs.Rows.Count > 0) Then
+                                Dim dtJobs As New DispatcherDS.JobsDataTable
+                                jobsTableAdapter.FillByJobRID(dtJobs, .jobJobRID)
+                                If (dtJobs.Rows.Count > 0) Then
                                     Dim dtRowJobs As DispatcherDS.JobsRow
-                                    dtRowJobs = dsJobs.Rows(0)
+                                    dtRowJobs = dtJobs.Rows(0)
                                     ' The stored status is captured before syncing. Both the time
                                     ' stamping here and the history insert after Update compare
                                     ' against it.
@@ -613,7 +613,7 @@ Friend Class DispatchGateJobDataManager
                                     End If
 
                                     dtRowJobs.SyncJobsRecordData(jobDetail)
-                                    Dim rowsCount As Integer = jobsTableAdapter.Update(dsJobs)
+                                    Dim rowsCount As Integer = jobsTableAdapter.Update(dtJobs)
                                     If (rowsCount > 0) Then
                                         ' History is written only after the job row update
                                         ' succeeds and only when the status changed. Saving the
@@ -670,10 +670,10 @@ Friend Class DispatchGateJobDataManager
             Try
                 Using ta As New DispatcherDSTableAdapters.ClientsTableAdapter
                     ta.Connection = DispatcherConn
-                    Dim dtJobs As New DispatcherDS.ClientsDataTable
-                    ta.FillByAccountNumberDesc(dtJobs, accountNumber)
-                    If (dtJobs.Rows.Count > 0) Then
-                        Return New DispatchGateClient(CType(dtJobs.Rows(0), DispatcherDS.ClientsRow))
+                    Dim dtClients As New DispatcherDS.ClientsDataTable
+                    ta.FillByAccountNumberDesc(dtClients, accountNumber)
+                    If (dtClients.Rows.Count > 0) Then
+                        Return New DispatchGateClient(CType(dtClients.Rows(0), DispatcherDS.ClientsRow))
                     Else
                         Return Nothing
                     End If
@@ -695,10 +695,10 @@ Friend Class DispatchGateJobDataManager
             Try
                 Using ta As New DispatcherDSTableAdapters.ClientsTableAdapter
                     ta.Connection = DispatcherConn
-                    Dim dtJobs As New DispatcherDS.ClientsDataTable
-                    ta.FillByCompanyDesc(dtJobs, paymentBy)
-                    If (dtJobs.Rows.Count > 0) Then
-                        Return New DispatchGateClient(CType(dtJobs.Rows(0), DispatcherDS.ClientsRow))
+                    Dim dtClients As New DispatcherDS.ClientsDataTable
+                    ta.FillByCompanyDesc(dtClients, paymentBy)
+                    If (dtClients.Rows.Count > 0) Then
+                        Return New DispatchGateClient(CType(dtClients.Rows(0), DispatcherDS.ClientsRow))
                     Else
                         Return Nothing
                     End If
@@ -720,10 +720,10 @@ Friend Class DispatchGateJobDataManager
             Try
                 Using ta As New DispatcherDSTableAdapters.ClientsTableAdapter
                     ta.Connection = DispatcherConn
-                    Dim dtJobs As New DispatcherDS.ClientsDataTable
-                    ta.FillByClientRID(dtJobs, clientRID)
-                    If (dtJobs.Rows.Count > 0) Then
-                        Return New DispatchGateClient(CType(dtJobs.Rows(0), DispatcherDS.ClientsRow))
+                    Dim dtClients As New DispatcherDS.ClientsDataTable
+                    ta.FillByClientRID(dtClients, clientRID)
+                    If (dtClients.Rows.Count > 0) Then
+                        Return New DispatchGateClient(CType(dtClients.Rows(0), DispatcherDS.ClientsRow))
                     Else
                         Return Nothing
                     End If
@@ -836,9 +836,9 @@ Friend Class DispatchGateJobDataManager
                     Dim dtAcardaFieldSource As New AcardaLibDS.acardaFieldSourceDataTable
                     ta.FillByFieldID(dtAcardaFieldSource, fieldID)
                     If (dtAcardaFieldSource.Rows.Count > 0) Then
-                        Dim AcardaFieldSourceRow As AcardaLibDS.acardaFieldSourceRow = CType(dtAcardaFieldSource.Rows(0), AcardaLibDS.acardaFieldSourceRow)
-                        If (Not AcardaFieldSourceRow.IsfsrFieldNameNull) Then
-                            Return AcardaFieldSourceRow.fsrFieldName.Trim
+                        Dim fieldSourceRow As AcardaLibDS.acardaFieldSourceRow = CType(dtAcardaFieldSource.Rows(0), AcardaLibDS.acardaFieldSourceRow)
+                        If (Not fieldSourceRow.IsfsrFieldNameNull) Then
+                            Return fieldSourceRow.fsrFieldName.Trim
                         Else
                             Return String.Empty
                         End If
@@ -1232,7 +1232,7 @@ Friend Class DispatchGateJobDataManager
 
             If (dt.Rows.Count > 0) Then
                 DispatchGateJobLogging.LogMessage("Comparing [{1}] warning records ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, dt.Rows.Count)
-                Dim warnings As New List(Of Lorrinix.dispatchGate.DispatchGateJobDataManager.WarningMessage)
+                Dim warnings As New List(Of WarningMessage)
                 ' Loop over the rows and do similarity matches against each message and see if we get over the precision threshold
                 For Each dr As DispatcherDS.WarningsRow In dt
                     If (Not dr.IswrnSearchTextNull AndAlso Not dr.IswrnMessageNull AndAlso Not String.IsNullOrEmpty(dr.wrnMessage.Trim)) Then
@@ -1241,14 +1241,14 @@ Friend Class DispatchGateJobDataManager
                         Dim matchPrecision As Double = LetterPairSimilarity.CompareStrings(searchText, dr.wrnSearchText.Trim)
                         If (matchPrecision >= searchPrecision) Then
                             DispatchGateJobLogging.LogMessage("Comparing strings [{1}] [{2}] precision match [{3}]% ({0})", DispatchGateJobLogging.LogSeverity.Information, System.Reflection.MethodBase.GetCurrentMethod.Name, searchText, dr.wrnSearchText.Trim, matchPrecision.ToString("F"))
-                            warnings.Add(New DispatchGateJobDataManager.WarningMessage(matchPrecision, dr.wrnSearchText.Trim, dr.wrnMessage.Trim))
+                            warnings.Add(New WarningMessage(matchPrecision, dr.wrnSearchText.Trim, dr.wrnMessage.Trim))
                         End If
                     End If
                 Next
                 ' Sort the warning in order of precision match, least to greatest
                 warnings.Sort()
                 ' Now append then to the warnings message N.B. so that the most accurate is last and so at the beginning of the warnings message
-                For Each warningMessage As DispatchGateJobDataManager.WarningMessage In warnings
+                For Each warningMessage As WarningMessage In warnings
                     ' Entries are separated by three spaces. The final Trim removes the trailing
                     ' separator left by the first entry inserted.
                     sb.Insert(0, String.Format("{0} {1}   ", warningMessage.SearchText.Trim, warningMessage.WarningText.Trim))
@@ -1323,7 +1323,7 @@ Friend Class DispatchGateJobDataManager
     ''' them.
     ''' </summary>
     Friend Function GetJobStatusHistory(ByVal jobRID As Integer) As List(Of DispatchGateStatusHistory)
-        Dim m_History As New List(Of DispatchGateStatusHistory)
+        Dim history As New List(Of DispatchGateStatusHistory)
         Dim retryCount As Integer
         SyncLock thisLock
             Do
@@ -1331,10 +1331,10 @@ Friend Class DispatchGateJobDataManager
                     Using statusHistoryTableAdapter As New DispatcherDSTableAdapters.StatusHistoryTableAdapter
                         statusHistoryTableAdapter.Connection = DispatcherConn
 
-                        Dim dsStatusHistory As New DispatcherDS.StatusHistoryDataTable
-                        statusHistoryTableAdapter.FillByJobRID(dsStatusHistory, jobRID)
-                        For Each dtRowStatusHistory As DispatcherDS.StatusHistoryRow In dsStatusHistory
-                            m_History.Add(New DispatchGateStatusHistory(dtRowStatusHistory))
+                        Dim dtStatusHistory As New DispatcherDS.StatusHistoryDataTable
+                        statusHistoryTableAdapter.FillByJobRID(dtStatusHistory, jobRID)
+                        For Each dtRowStatusHistory As DispatcherDS.StatusHistoryRow In dtStatusHistory
+                            history.Add(New DispatchGateStatusHistory(dtRowStatusHistory))
                         Next
                     End Using
                     Exit Do
@@ -1347,7 +1347,7 @@ Friend Class DispatchGateJobDataManager
                     End If
                 End Try
             Loop
-            Return m_History
+            Return history
         End SyncLock
     End Function
 

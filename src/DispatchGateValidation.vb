@@ -19,16 +19,13 @@ Friend Class DispatchGateValidation
     ''' </summary>
     Public Overrides Function ToString() As String
 
-        Dim returnVal As String
         Dim validationBuilder As New StringBuilder()
 
         For Each key As String In ValidationList.Keys
             validationBuilder.AppendLine(key & ": " & ValidationList(key))
         Next
 
-        returnVal = validationBuilder.ToString
-
-        Return returnVal
+        Return validationBuilder.ToString
 
     End Function
 

@@ -19,14 +19,14 @@ Module modDatabaseErrorHandler
 
         If exc IsNot Nothing Then
 
-            Dim rndNumber As New Random()
+            Dim random As New Random()
             ' Matching on the full type name retries only these exact types. A derived exception
             ' type falls to Case Else and is not retried.
-            Dim mName As String = exc.GetType().ToString()
+            Dim exceptionTypeName As String = exc.GetType().ToString()
 
             Try
 
-                Select Case mName
+                Select Case exceptionTypeName
 
                     Case GetType(DBConcurrencyException).ToString()
 
@@ -45,7 +45,7 @@ Module modDatabaseErrorHandler
                             ' The upper bound is exclusive and grows with errorCount, so error 1
                             ' sleeps 250-749ms and error 5 sleeps 250-1749ms. The random spread
                             ' keeps competing writers from retrying in step.
-                            Dim sleepTime As Integer = rndNumber.Next(250, 250 * errorCount + 500)
+                            Dim sleepTime As Integer = random.Next(250, 250 * errorCount + 500)
 
                             DispatchGateJobLogging.LogMessage("A concurrency exception caught updating record, sleeping [{1}]ms error count [{2}] ({0})", DispatchGateJobLogging.LogSeverity.Information, methodName, sleepTime, errorCount)
 
@@ -103,7 +103,7 @@ Module modDatabaseErrorHandler
                                         Else
 
                                             ' sleep for at least 100ms and maxium error count * 250ms 
-                                            Dim sleepTime As Integer = rndNumber.Next(100, 250 * errorCount)
+                                            Dim sleepTime As Integer = random.Next(100, 250 * errorCount)
 
                                             ' With errorCount 1 the sleep lies in 100-249ms, and
                                             ' with 5 in 100-1249ms. An errorCount below 1 puts the
@@ -145,7 +145,7 @@ Module modDatabaseErrorHandler
 
                     Case Else
 
-                        DispatchGateJobLogging.LogMessage("Exception of type [{1} - {2}] caught ({0})", DispatchGateJobLogging.LogSeverity.Report, methodName, mName, exc.Message)
+                        DispatchGateJobLogging.LogMessage("Exception of type [{1} - {2}] caught ({0})", DispatchGateJobLogging.LogSeverity.Report, methodName, exceptionTypeName, exc.Message)
 
                         Return False
 
