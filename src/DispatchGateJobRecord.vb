@@ -208,8 +208,8 @@ Imports System.Xml.Serialization
             .m_jobDTPendingDispatch = Nothing
             .m_jobDTRequired = modDispatchGateUtilities.DateNowZeroSeconds()
             .m_jobDTScheduledTime = modDispatchGateUtilities.DateNowZeroSeconds()
-            .m_jobEmailStatus = 0
-            .m_jobExportStatus = 0 ' 0=Not Exported
+            .m_jobEmailStatus = DispatchGateEnums.EmailStatus.NoEmail
+            .m_jobExportStatus = DispatchGateEnums.JobExportStatus.None
             ' jobJobNumber and jobJobRID go to 0 so the record no longer refers to the source
             ' job's row or number.
             .m_jobJobNumber = 0
@@ -217,8 +217,8 @@ Imports System.Xml.Serialization
             ' The field is assigned directly, so the 10-character check in the jobResponseTime
             ' setter is not involved.
             .m_jobResponseTime = String.Empty
-            ' Status RID restarts at 1, whereas the other ids reset here go to 0.
-            .m_jobSusRID = 1
+            ' Status restarts at NewJob, whereas the other ids reset here go to 0.
+            .m_jobSusRID = DispatchGateEnums.JobStatus.NewJob
             .m_jobVehicleOrder = 0
             .m_IsNewRecord = True
         End With
@@ -1234,37 +1234,37 @@ Imports System.Xml.Serialization
         Get
 
             Dim sbAddress As New StringBuilder()
-            Dim seperator As String = String.Empty
+            Dim separator As String = String.Empty
             ' The separator stays empty until the first part is written. This keeps a leading
             ' ", " off the result when the client or earlier parts are blank.
             If Not String.IsNullOrEmpty(Me.m_jobToClient.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobToClient.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobToClient.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(Me.m_jobToAddressLine1.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobToAddressLine1.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobToAddressLine1.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(Me.m_jobToAddressLine2.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobToAddressLine2.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobToAddressLine2.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(Me.m_jobToSuburb.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobToSuburb.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobToSuburb.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(Me.m_jobToCity.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobToCity.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobToCity.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(Me.m_jobToPostCode.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobToPostCode.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobToPostCode.Trim)
+                separator = ", "
             End If
 
             Return sbAddress.ToString.Trim
@@ -1280,35 +1280,35 @@ Imports System.Xml.Serialization
         Get
 
             Dim sbAddress As New StringBuilder()
-            Dim seperator As String = String.Empty
+            Dim separator As String = String.Empty
             If Not String.IsNullOrEmpty(Me.m_jobFromClient.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobFromClient.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobFromClient.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(Me.m_jobFromAddressLine1.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobFromAddressLine1.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobFromAddressLine1.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(Me.m_jobFromAddressLine2.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobFromAddressLine2.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobFromAddressLine2.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(Me.m_jobFromSuburb.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobFromSuburb.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobFromSuburb.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(Me.m_jobFromCity.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobFromCity.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobFromCity.Trim)
+                separator = ", "
             End If
 
             If Not String.IsNullOrEmpty(Me.m_jobFromPostCode.Trim) Then
-                sbAddress.AppendFormat("{0}{1}", seperator, Me.m_jobFromPostCode.Trim)
-                seperator = ", "
+                sbAddress.AppendFormat("{0}{1}", separator, Me.m_jobFromPostCode.Trim)
+                separator = ", "
             End If
 
             Return sbAddress.ToString.Trim

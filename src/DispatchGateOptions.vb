@@ -706,7 +706,6 @@ Friend Class DispatchGateOptions
             If Not dr.IsoptShowJobsAlertNull Then .m_optShowJobsAlert = dr.optShowJobsAlert
             If Not dr.IsoptShowJRTypesNull Then .m_optShowJRTypes = dr.optShowJRTypes
             If Not dr.IsoptShowJRVehiclesNull Then .m_optShowJRVehicles = dr.optShowJRVehicles
-            If Not dr.IsoptShowJRVehiclesNull Then .m_optShowJRVehicles = dr.optShowJRVehicles
             If Not dr.IsoptSuburbLeadtimeNull Then .m_optSuburbLeadtime = dr.optSuburbLeadtime
             If Not dr.IsoptThirdWarningNull Then .m_optThirdWarning = dr.optThirdWarning
             If Not dr.IsoptUseFromDDLNull Then .m_optUseFromDDL = dr.optUseFromDDL
